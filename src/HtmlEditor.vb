@@ -25,7 +25,7 @@ Public Class HtmlEditor
         WebBrowser1.DocumentText = ""
         ' Switches the loaded empty document into editing mode so the toolbar ExecCommand calls
         ' act on what the user types.
-        WebBrowser1.Document.ExecCommand("EditMode", False, Nothing)
+        WebBrowser1.Document?.ExecCommand("EditMode", False, Nothing)
         AnzeigeWechsel()
     End Sub
     ''' <summary>
@@ -67,7 +67,7 @@ Public Class HtmlEditor
     ''' Loads the same string into both views, so the text view shows HTML markup unchanged.
     ''' </summary>
     Public Sub Add(ByVal strText As String)
-        WebBrowser1.Document.OpenNew(False)
+        WebBrowser1.Document?.OpenNew(False)
         WebBrowser1.DocumentText = strText
         TextBox1.Text = strText
     End Sub
