@@ -67,7 +67,8 @@ Namespace OutlookSerienmail
             strFeldname = ""
             blnZeichen = True
           Case "]"
-            Ersetzen.Add(strFeldname)
+            ' A "]" with no "[" before it is plain text, not a field.
+            If blnZeichen Then Ersetzen.Add(strFeldname)
             blnZeichen = False
             strFeldname = Nothing
           Case Else
