@@ -50,25 +50,27 @@ Public Class DialogeTests
     End Sub
 
     <Fact>
-    Public Sub VcardGibtDenGewaehltenKontakt()
+    Public Sub VisitenkarteWirdImDialogGewaehlt()
         Dim Outlook = NeuesOutlook()
-        Dim Jonas As ContactItem = Outlook.GetNamespace("MAPI").GetDefaultFolder(OlDefaultFolders.olFolderContacts).Items(1)
-        Dim Dialog As New Vcard(Outlook)
+        Dim Jonas As ContactItem = KontaktNr(Outlook, 1)
+        Dim Dialog As New Einstellungen With {.objOutlook = Outlook}
         Dialog.Show()
-        Dialog.ListBoxKontakte.SelectedIndex = 1
-        Dialog.ButtonOK.PerformClick()
-        Assert.Equal("Jonas Keller", Dialog.KontaktName)
-        Assert.Equal(Jonas.EntryID, Dialog.EntryID)
+        ImDialog(Of Vcard)(AddressOf Dialog.ButtonVcard.PerformClick, Sub(Wahl)
+                                                                            Wahl.ListBoxKontakte.SelectedIndex = 1
+                                                                            Wahl.ButtonOK.PerformClick()
+                                                                        End Sub)
+        Assert.Equal("Jonas Keller", Dialog.TextBoxVcard.Text)
+        Assert.Equal("Jonas Keller", Einstellung.Vcard)
+        Assert.Equal(Jonas.EntryID, Einstellung.VcardID)
 
-        Dim OhneWahl As New Vcard(Outlook)
-        OhneWahl.Show()
-        OhneWahl.ButtonOK.PerformClick()
-        Assert.Null(OhneWahl.KontaktName)
-        Dim Abgebrochen As New Vcard(Outlook)
-        Abgebrochen.Show()
-        Abgebrochen.ListBoxKontakte.SelectedIndex = 0
-        Abgebrochen.ButtonAbbrechen.PerformClick()
-        Assert.Null(Abgebrochen.KontaktName)
+        ' With no contact chosen, or after Abbrechen, the stored card stays.
+        ImDialog(Of Vcard)(AddressOf Dialog.ButtonVcard.PerformClick, Sub(Wahl) Wahl.ButtonOK.PerformClick())
+        ImDialog(Of Vcard)(AddressOf Dialog.ButtonVcard.PerformClick, Sub(Wahl)
+                                                                            Wahl.ListBoxKontakte.SelectedIndex = 0
+                                                                            Wahl.ButtonAbbrechen.PerformClick()
+                                                                        End Sub)
+        Assert.Equal("Jonas Keller", Einstellung.Vcard)
+        Assert.Equal(Jonas.EntryID, Einstellung.VcardID)
     End Sub
 
     <Fact>

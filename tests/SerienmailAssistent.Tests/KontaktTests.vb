@@ -6,7 +6,7 @@ Public Class KontaktTests
     <Fact>
     Public Sub FeldnamenUndWerteDesKontakts()
         Dim Outlook = NeuesOutlook()
-        Dim Anna As ContactItem = Outlook.GetNamespace("MAPI").GetDefaultFolder(OlDefaultFolders.olFolderContacts).Items(0)
+        Dim Anna As ContactItem = KontaktNr(Outlook, 0)
         Dim Contact As New Kontakt(Anna)
         Dim Namen = Contact.Eigenschaften
         Assert.Equal(51, Namen.Distinct.Count)

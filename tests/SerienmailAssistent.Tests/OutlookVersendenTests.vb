@@ -6,7 +6,7 @@ Public Class OutlookVersendenTests
     <Fact>
     Public Sub NurNamenInKlammernWerdenErsetzt()
         Dim Outlook = NeuesOutlook()
-        Dim Anna As ContactItem = Outlook.GetNamespace("MAPI").GetDefaultFolder(OlDefaultFolders.olFolderContacts).Items(0)
+        Dim Anna As ContactItem = KontaktNr(Outlook, 0)
         OutlookVersenden.objOutlook = Outlook
         OutlookVersenden.strBody = "Liste 1] [Vorname] [x[Nachname] [Unbekannt]!"
         OutlookVersenden.FelderErsetzenErmitteln()

@@ -37,6 +37,17 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Public Sub NachDenEinstellungenZeigtDieListeDieNeuenSpalten()
+        Dim W = WizardOeffnen(NeuesOutlook())
+        ImDialog(Of Einstellungen)(AddressOf W.ButtonEinstellungen.PerformClick, Sub(Dialog)
+                                                                                     Dialog.CheckBox3.Checked = True
+                                                                                     Dialog.Button1.PerformClick()
+                                                                                 End Sub)
+        Assert.Equal({"Nachname", "Vorname", "Firma"}, W.ListViewEmpfaenger.Columns.Cast(Of ColumnHeader).Select(Function(Spalte) Spalte.Text))
+        Assert.Equal("Keller & Partner", W.ListViewEmpfaenger.Items(1).SubItems(2).Text)
+    End Sub
+
+    <Fact>
     Public Sub OhneKontakteOeffnetSichKeinWizard()
         Dim Datei As String = IO.Path.GetTempFileName
         IO.File.WriteAllText(Datei, "FirstName;LastName" & vbCrLf)
@@ -78,7 +89,7 @@ Public Class WizardTests
     <Fact>
     Public Sub SignaturUndVisitenkarteKommenInJedeMail()
         Dim Outlook = NeuesOutlook()
-        Dim Jonas As ContactItem = Outlook.GetNamespace("MAPI").GetDefaultFolder(OlDefaultFolders.olFolderContacts).Items(1)
+        Dim Jonas As ContactItem = KontaktNr(Outlook, 1)
         Einstellung.SignaturAuswahl = True
         Einstellung.TextSignatur = "Gruß nach [Ort]"
         Einstellung.VCardAuswahl = True
