@@ -97,6 +97,9 @@ Public Class Navigation
         End If
 
         RaiseEvent Panelwechsel(Pos - 1, cancel, NavigationRichtung.zurück)
+        If cancel Then
+            Exit Sub
+        End If
 
         ' Leaving the last panel turns finish back into next.
         If Pos = panels.Count - 1 Then

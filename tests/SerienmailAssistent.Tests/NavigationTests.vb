@@ -33,6 +33,8 @@ Public Class NavigationTests
         Sperren = True
         Nav.cmdNavigationWeiter.PerformClick()
         Assert.True(Panels(2).Visible)
+        Nav.cmdNavigationZurueck.PerformClick()
+        Assert.True(Panels(2).Visible)
 
         Sperren = False
         Nav.cmdNavigationWeiter.PerformClick()

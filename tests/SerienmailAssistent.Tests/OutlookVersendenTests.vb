@@ -8,9 +8,9 @@ Public Class OutlookVersendenTests
         Dim Outlook = NeuesOutlook()
         Dim Anna As ContactItem = KontaktNr(Outlook, 0)
         OutlookVersenden.objOutlook = Outlook
-        OutlookVersenden.strBody = "Liste 1] [Vorname] [x[Nachname] [Unbekannt]!"
+        OutlookVersenden.strBody = "Liste 1] [Vorname]] [x[Nachname] [Unbekannt]!"
         OutlookVersenden.FelderErsetzenErmitteln()
-        Assert.Equal("Liste 1] Anna [xBerger !", New OutlookVersenden(Anna.EntryID).GetBody)
+        Assert.Equal("Liste 1] Anna] [xBerger !", New OutlookVersenden(Anna.EntryID).GetBody)
     End Sub
 
 End Class
