@@ -54,7 +54,7 @@ Public Class Connect : Implements IDTExtensibility2
 
 #Region "Funktionen von IDTExtensibility2"
   ''' <summary>
-  ''' Empty bodies are required by IDTExtensibility2.
+  ''' IDTExtensibility2 requires all five; the empty bodies have nothing to do.
   ''' </summary>
   Public Sub OnBeginShutdown(ByRef custom As System.Array) Implements Extensibility.IDTExtensibility2.OnBeginShutdown
 
@@ -70,7 +70,11 @@ Public Class Connect : Implements IDTExtensibility2
 
 
   Public Sub OnDisconnection(ByVal RemoveMode As Extensibility.ext_DisconnectMode, ByRef custom As System.Array) Implements Extensibility.IDTExtensibility2.OnDisconnection
-
+    ' The bar and its button go with the add-in, so connecting again adds them anew.
+    If objButton IsNot Nothing Then
+      objButton.Parent.Delete()
+      objButton = Nothing
+    End If
   End Sub
 
   Public Sub OnConnection(ByVal application As Object, ByVal connectMode As Extensibility.ext_ConnectMode, ByVal addInInst As Object, ByRef custom As System.Array) Implements Extensibility.IDTExtensibility2.OnConnection

@@ -34,10 +34,16 @@ Namespace Microsoft.Office.Core
 
         Friend Sub New(ByVal Leiste As ToolStrip)
             Me.Leiste = Leiste
-            Controls = New CommandBarControls(Leiste)
+            Controls = New CommandBarControls(Me, Leiste)
         End Sub
 
         Public ReadOnly Property Controls As CommandBarControls
+
+        ' Takes the bar and its buttons out of the window.
+        Public Sub Delete()
+            Leiste.Parent?.Controls.Remove(Leiste)
+            Leiste.Dispose()
+        End Sub
 
         Public Property Visible As Boolean
             Get
@@ -62,20 +68,24 @@ Namespace Microsoft.Office.Core
     End Class
 
     Public Class CommandBarControls
+        Private ReadOnly Bar As CommandBar
         Private ReadOnly Leiste As ToolStrip
 
-        Friend Sub New(ByVal Leiste As ToolStrip)
+        Friend Sub New(ByVal Bar As CommandBar, ByVal Leiste As ToolStrip)
+            Me.Bar = Bar
             Me.Leiste = Leiste
         End Sub
 
         Public Function Add(Optional ByVal Type As Object = Nothing) As CommandBarControl
             Dim Knopf As New ToolStripButton
             Leiste.Items.Add(Knopf)
-            Return New CommandBarButton(Knopf)
+            Return New CommandBarButton(Knopf) With {.Parent = Bar}
         End Function
     End Class
 
     Public MustInherit Class CommandBarControl
+        ' The bar that holds the control.
+        Public Property Parent As CommandBar
     End Class
 
     Public Class CommandBarButton
