@@ -141,7 +141,7 @@ Public Class HtmlEditor
     End Sub
 
     Private Sub ToolStripButtonLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonLink.Click
-        WebBrowser1.Document.ExecCommand("createlink", False, Nothing)
+        WebBrowser1.Document.ExecCommand("createlink", True, Nothing)
     End Sub
 
     Private Sub ToolStripButtonRule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonRule.Click
@@ -226,6 +226,7 @@ Public Class HtmlEditor
                     WebBrowser1.Document.ExecCommand("Fontsize", False, intGröße)
                 End If
         End Select
+        SchriftDialog.Dispose()
 
 
     End Sub
