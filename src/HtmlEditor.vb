@@ -10,7 +10,6 @@ Public Class HtmlEditor
         text = 2
     End Enum
     Private mAnzeige As Ansicht = Ansicht.html
-    Private i As String
     Private rm As ResourceManager
     Public Sub New()
 
