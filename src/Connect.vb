@@ -85,10 +85,10 @@ Public Class Connect : Implements IDTExtensibility2
       If applicationObject.Explorers.Count > 0 Then
         ' The last argument makes the bar temporary, so it is not saved and is created again on
         ' each connection.
-        Dim cmdExistingBar = applicationObject.ActiveExplorer.CommandBars.Add("IXRORIO SerienMail-Assistent", , , True)
-        cmdExistingBar.Visible = True
-        cmdExistingBar.Position = MsoBarPosition.msoBarTop
-        objButton = CType(cmdExistingBar.Controls.Add(MsoControlType.msoControlButton), CommandBarButton)
+        Dim cmdBar = applicationObject.ActiveExplorer.CommandBars.Add("IXRORIO SerienMail-Assistent", , , True)
+        cmdBar.Visible = True
+        cmdBar.Position = MsoBarPosition.msoBarTop
+        objButton = CType(cmdBar.Controls.Add(MsoControlType.msoControlButton), CommandBarButton)
         objButton.Style = MsoButtonStyle.msoButtonCaption
         objButton.Caption = "Serien Mail Assistent"
       End If
